@@ -29,7 +29,7 @@ Partial Friend Class Form1
         Try
             D = DLogGamma(D)
 
-            ' Log Gamma of 0.1 is 2.25271265173424
+            ' Log Gamma of 0.1 is 2.25271265173421
             Text2.Text = CStr(D)
         Catch ex As System.BadImageFormatException
             ' Overwrite previous value.

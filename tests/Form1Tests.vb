@@ -1,0 +1,26 @@
+' Drives Form1 as a user does: type into a text box, click a button, read the result.
+Public Class Form1Tests
+    <Fact>
+    Public Sub DRanUGivesANewUniformNumberAtEachClick()
+        Using F As New Form1()
+            F.Show()
+            F.Command1.PerformClick()
+            Dim First As Double = CDbl(F.Text1.Text)
+            F.Command1.PerformClick()
+            Dim Second As Double = CDbl(F.Text1.Text)
+            Assert.InRange(First, 0.0, 0.9999999999)
+            Assert.InRange(Second, 0.0, 0.9999999999)
+            Assert.NotEqual(First, Second)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DLogGammaOfPointOne()
+        Using F As New Form1()
+            F.Show()
+            F.Text2.Text = "0.1"
+            F.Command2.PerformClick()
+            Assert.Equal(2.2527126517342, CDbl(F.Text2.Text), 0.000000000001)
+        End Using
+    End Sub
+End Class
