@@ -23,4 +23,29 @@ Public Class Form1Tests
             Assert.Equal(2.2527126517342, CDbl(F.Text2.Text), 0.000000000001)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub IInvertInvertsTheDefaultMatrix()
+        Using F As New Form1()
+            F.Show()
+            F.Command3.PerformClick()
+            Assert.Equal(1.0, CDbl(F.Text3.Text), 0.000000000001)
+            Assert.Equal(0.0, CDbl(F.Text4.Text), 0.000000000001)
+            Assert.Equal(-2.0 / 3.0, CDbl(F.Text5.Text), 0.000000000001)
+            Assert.Equal(1.0 / 3.0, CDbl(F.Text6.Text), 0.000000000001)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub IInvertLeavesASingularMatrixAsItWas()
+        Using F As New Form1()
+            F.Show()
+            F.Text3.Text = "1"
+            F.Text4.Text = "2"
+            F.Text5.Text = "2"
+            F.Text6.Text = "4"
+            F.Command3.PerformClick()
+            Assert.Equal({"1", "2", "2", "4"}, {F.Text3.Text, F.Text4.Text, F.Text5.Text, F.Text6.Text})
+        End Using
+    End Sub
 End Class
