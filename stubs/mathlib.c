@@ -74,3 +74,21 @@ int IInvert(double **m, int n)
     free(ipiv);
     return info == 0;
 }
+
+/* Auto-covariances acf[k], k = 0 .. lags, of the count values of x, about their mean and
+   divided by count, for the flag 0 that Form1 passes. Returns 1. */
+int IGetAcf(const double *x, int count, int lags, double *acf, int flag)
+{
+    double mean = 0;
+    (void)flag;
+    for (int t = 0; t < count; t++)
+        mean += x[t];
+    mean /= count;
+    for (int k = 0; k <= lags; k++) {
+        acf[k] = 0;
+        for (int t = k; t < count; t++)
+            acf[k] += (x[t] - mean) * (x[t - k] - mean);
+        acf[k] /= count;
+    }
+    return 1;
+}

@@ -48,4 +48,14 @@ Public Class Form1Tests
             Assert.Equal({"1", "2", "2", "4"}, {F.Text3.Text, F.Text4.Text, F.Text5.Text, F.Text6.Text})
         End Using
     End Sub
+
+    <Fact>
+    Public Sub IGetAcfShowsTheAutoCovariancesAtLagsZeroAndOne()
+        Using F As New Form1()
+            F.Show()
+            F.Command4.PerformClick()
+            Assert.Equal(65.0 / 36.0, CDbl(F.Text7.Text), 0.00000000000001)
+            Assert.Equal(-85.0 / 216.0, CDbl(F.Text8.Text), 0.00000000000001)
+        End Using
+    End Sub
 End Class
