@@ -23,16 +23,14 @@ Partial Friend Class Form1
     Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
         ' Log-Gamma of a constant
         Dim D As Double
-        ' CDbl runs outside the Try, so non-numeric text raises an exception that the Catch does
-        ' not handle.
-        D = CDbl(Text2.Text)
         Try
+            D = CDbl(Text2.Text)
             D = DLogGamma(D)
 
             ' Log Gamma of 0.1 is 2.25271265173421
             Text2.Text = CStr(D)
-        Catch ex As System.BadImageFormatException
-            ' Overwrite previous value.
+        Catch ex As System.Exception
+            ' Text that is no number, or a library that can't be loaded. Overwrite previous value.
             Text2.Text = "failed"
         End Try
     End Sub

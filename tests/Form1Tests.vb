@@ -21,6 +21,9 @@ Public Class Form1Tests
             F.Text2.Text = "0.1"
             F.Command2.PerformClick()
             Assert.Equal(2.2527126517342, CDbl(F.Text2.Text), 0.000000000001)
+            F.Text2.Text = "abc"
+            F.Command2.PerformClick()
+            Assert.Equal("failed", F.Text2.Text)
         End Using
     End Sub
 
