@@ -63,6 +63,15 @@ Partial Friend Class Form1
         ' line.
         MatFreeBlock(P)
 
+        ' A singular matrix has no inverse. Overwrite the entries, as DLogGamma does on failure.
+        If vtemp = 0 Then
+            Text3.Text = "failed"
+            Text4.Text = "failed"
+            Text5.Text = "failed"
+            Text6.Text = "failed"
+            Exit Sub
+        End If
+
         Text3.Text = CStr(M(0))
         Text4.Text = CStr(M(1))
         Text5.Text = CStr(M(2))

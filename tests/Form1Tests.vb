@@ -40,7 +40,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub IInvertLeavesASingularMatrixAsItWas()
+    Public Sub IInvertShowsFailedForASingularMatrix()
         Using F As New Form1()
             F.Show()
             F.Text3.Text = "1"
@@ -48,7 +48,7 @@ Public Class Form1Tests
             F.Text5.Text = "2"
             F.Text6.Text = "4"
             F.Command3.PerformClick()
-            Assert.Equal({"1", "2", "2", "4"}, {F.Text3.Text, F.Text4.Text, F.Text5.Text, F.Text6.Text})
+            Assert.Equal({"failed", "failed", "failed", "failed"}, {F.Text3.Text, F.Text4.Text, F.Text5.Text, F.Text6.Text})
         End Using
     End Sub
 
