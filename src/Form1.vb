@@ -47,14 +47,14 @@ Partial Friend Class Form1
         M(3) = CDbl(Text6.Text)
 
         Dim P As IntPtr
-        Dim vtemp As Integer
+        Dim Inverted As Integer
         P = MatAllocBlock(2, 2)
 
         ' Copy double matrix to C Matrix block
         MatCopyVecr(P, M, 2, 2)
 
         ' Inverts the matrix.
-        vtemp = IInvert(P, 2)
+        Inverted = IInvert(P, 2)
 
         ' Copy C matrix back to Double matrix.
         VecrCopyMat(M, P, 2, 2)
@@ -64,7 +64,7 @@ Partial Friend Class Form1
         MatFreeBlock(P)
 
         ' A singular matrix has no inverse. Overwrite the entries, as DLogGamma does on failure.
-        If vtemp = 0 Then
+        If Inverted = 0 Then
             Text3.Text = "failed"
             Text4.Text = "failed"
             Text5.Text = "failed"
