@@ -80,7 +80,6 @@ Partial Friend Class Form1
 
     Private Sub Command4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command4.Click
         ' Calculates the auto-covariance function.
-        Dim V As Integer
         Dim S(6) As Double
         Dim A(6) As Double
         S(0) = 1
@@ -89,7 +88,7 @@ Partial Friend Class Form1
         S(3) = 0
         S(4) = 1
         S(5) = 4
-        V = IGetAcf(S, 6, 2, A, 0)
+        IGetAcf(S, 6, 2, A, 0)
         Text7.Text = CStr(A(0))
         Text8.Text = CStr(A(1))
     End Sub
